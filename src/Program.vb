@@ -1,0 +1,7 @@
+Module Program
+
+    Sub Main()
+        frmCalculateBaudrate.ShowDialog()
+    End Sub
+
+End Module
