@@ -32,6 +32,10 @@ Public Class frmCalculateBaudrate
         ' of +0.16%.
         Dim wert As Integer = CInt(CDbl(cmbFrequency.Text) / CDbl(cmbBaudrate.Text) / 16 - 1)
 
+        ' A value out of range leaves the mode's boxes empty, not showing the last result.
+        txtUBRRValueNSM.Clear()
+        txtRealBautrateNSM.Clear()
+        txtBaudrateErrorNSM.Clear()
         If wert < 0 Then
             ValueError(UBRRErrHinw(0), Mode(0))
         ElseIf wert > 4095 Then
@@ -49,6 +53,9 @@ Public Class frmCalculateBaudrate
         Dim wert2 As Integer = CInt(CDbl(cmbFrequency.Text) / CDbl(cmbBaudrate.Text) / 8 - 1)
 
 
+        txtUBRRValueDSM.Clear()
+        txtRealBautrateDSM.Clear()
+        txtBaudrateErrorDSM.Clear()
         If wert2 < 0 Then
             ValueError(UBRRErrHinw(0), Mode(1))
 

@@ -82,6 +82,7 @@ Public Class frmCalculateBaudrateTests
 
             Assert.Equal({"Value Error: UBRR Wert im Doppel Speed Modus darf maximal 4095 betragen! Sie müssen die Frequenz verringern oder die Baudrate vergrößern!"}, closer.Boxes)
             Assert.Equal("3839", frm.txtUBRRValueNSM.Text)
+            Assert.Equal("", frm.txtUBRRValueDSM.Text & frm.txtRealBautrateDSM.Text & frm.txtBaudrateErrorDSM.Text)
 
             frm.cmbFrequency.Text = "1000000"
             closer.Boxes.Clear()
@@ -91,6 +92,8 @@ Public Class frmCalculateBaudrateTests
             Assert.Equal(2, closer.Boxes.Count)
             Assert.StartsWith("Value Error: UBRR Wert im Normal Speed Modus darf mindestens Null", closer.Boxes(0))
             Assert.StartsWith("Value Error: UBRR Wert im Doppel Speed Modus darf mindestens Null", closer.Boxes(1))
+            Assert.Equal("", frm.txtUBRRValueNSM.Text & frm.txtRealBautrateNSM.Text & frm.txtBaudrateErrorNSM.Text)
+            Assert.Equal("", frm.txtUBRRValueDSM.Text)
         End Using
     End Sub
 
