@@ -76,10 +76,9 @@ Public Class frmCalculateBaudrate
     End Sub
     Private Sub ValueError(ByVal OnValErr As String, ByVal Mode As String)
 
-        Dim pos As Integer = 13
         ' Position 13 falls between the two spaces after "UBRR Wert im", so the mode name fits in
         ' there. Changing the start of either message moves where it lands.
-        OnValErr = OnValErr.Insert(pos, Mode)
+        OnValErr = OnValErr.Insert(13, Mode)
 
         MsgBox(OnValErr, MsgBoxStyle.OkOnly Or MsgBoxStyle.Exclamation, "Value Error")
 
