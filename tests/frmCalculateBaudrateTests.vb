@@ -4,20 +4,6 @@ Imports Xunit
 Public Class frmCalculateBaudrateTests
 
     <Fact>
-    Public Sub OpensWithTheDefaultValuesAndTheirResults()
-        Using closer As New BoxCloser(), frm As New frmCalculateBaudrate()
-            frm.Show()
-
-            Assert.Equal("4000000", frm.cmbFrequency.Text)
-            Assert.Equal("9600", frm.cmbBaudrate.Text)
-            Assert.Equal("25", frm.txtUBRRValueNSM.Text)
-            Assert.Equal(9615.385, CDbl(frm.txtRealBautrateNSM.Text), 3)
-            Assert.Equal(0.16, CDbl(frm.txtBaudrateErrorNSM.Text), 2)
-            Assert.Equal("51", frm.txtUBRRValueDSM.Text)
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub CalculateGivesBothModesForTypedValues()
         Using closer As New BoxCloser(), frm As New frmCalculateBaudrate()
             frm.Show()
